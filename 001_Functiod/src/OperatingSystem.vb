@@ -1,0 +1,44 @@
+Imports Microsoft.Win32
+Imports System.Math
+Imports System.Management
+
+Public Class OperatingSystem
+
+ Public Shared Function InstallationDate()
+  Dim TheDateOS As Date
+  Dim OSQuery As New ManagementObjectSearcher("SELECT * FROM Win32_OperatingSystem")
+  ' The last object returned wins; if there are none, the default Date is returned.
+  For Each OperatingSystem As ManagementObject In OSQuery.Get
+   TheDateOS = ManagementDateTimeConverter.ToDateTime(CStr(OperatingSystem("InstallDate")))
+  Next
+  Return TheDateOS
+ End Function
+
+ Public Shared Function LastBootUpTime()
+  Dim TheDateOS As Date
+  Dim OSQuery As New ManagementObjectSearcher("SELECT * FROM Win32_OperatingSystem")
+  For Each OperatingSystem As ManagementObject In OSQuery.Get
+   TheDateOS = ManagementDateTimeConverter.ToDateTime(CStr(OperatingSystem("lastbootuptime")))
+  Next
+  Return TheDateOS
+ End Function
+
+ Public Shared Function Uptime()
+  Dim Div As Double
+  Dim Minutes, RestMin As Integer
+  Dim TickCount = Environment.TickCount
+  ' Round uses banker's rounding: 5,430,000 ms gives 90.5, which rounds to 90, shown as "90 min or
+  ' 1 hour and 30 min".
+  Minutes = Round(TickCount / 1000 / 60)
+  Dim Hours As Double = Round(TickCount / 1000 / 60 / 60, 2)
+  Div = Floor(Minutes / 60)
+  RestMin = Minutes Mod 60
+  ' Exactly 60 minutes still gets the short form.
+  If Minutes > 60 Then
+   Return (Minutes).ToString & " min or " & Div.ToString & " hour and " & RestMin & " min"
+  Else
+   Return (Minutes).ToString + " min"
+  End If
+ End Function
+
+End Class
