@@ -1,0 +1,91 @@
+Imports Functiod
+
+Public Class FunctiodTests
+
+    Private Shared Function Local(ByVal utc As Date) As Date
+        Return Date.SpecifyKind(utc, DateTimeKind.Utc).ToLocalTime()
+    End Function
+
+    <Fact>
+    Sub StartupProgramsFillARowEachAfterClearingTheList()
+        NewRepository()
+        WriteClass("Win32_StartupCommand", "Caption=Updater" & vbLf & "Command=updater.exe /q" & vbLf & "User=Public",
+                   "Caption=Mixer" & vbLf & "Command=mixer.exe" & vbLf & "User=Admin")
+        Dim list As New ListView
+        list.Items.Add("stale")
+        Startup.EnumerateStartupPro(list)
+        Assert.Equal(2, list.Items.Count)
+        Assert.Equal({"Mixer", "mixer.exe", "Admin"}, list.Items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
+    End Sub
+
+    <Fact>
+    Sub SoundDevicesGetANodeEachWithTheirManufacturer()
+        NewRepository()
+        WriteClass("Win32_SoundDevice", "Caption=HD Audio" & vbLf & "Manufacturer=Acme", "Caption=USB Audio" & vbLf & "Manufacturer=Generic")
+        Dim tree As New TreeView
+        sound.GetSoundDevices(tree)
+        Assert.Equal({"Sound Device : HD Audio", "Sound Device : USB Audio"}, tree.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+        Assert.Equal("Manufacturer : Generic", tree.Nodes(1).Nodes(0).Text)
+    End Sub
+
+    <Fact>
+    Sub OpticalDrivesListCaptionAndLetter()
+        NewRepository()
+        WriteClass("Win32_CDROMDrive", "Caption=DVD RW" & vbLf & "Id=E:")
+        Dim list As New ListView
+        CDRomDrive.EnumDrives(list)
+        Assert.Equal("DVD RW", list.Items(0).Text)
+        Assert.Equal("E:", list.Items(0).SubItems(1).Text)
+    End Sub
+
+    <Fact>
+    Sub AMissingClassShowsTheWmiErrorAndLeavesTheListEmpty()
+        NewRepository()
+        Dim list As New ListView
+        list.Items.Add("stale")
+        Dim shown = MessagesShown(Sub() CDRomDrive.EnumDrives(list))
+        Assert.Equal({"An error occurred while querying for WMI data: Invalid class"}, shown)
+        Assert.Equal(0, list.Items.Count)
+    End Sub
+
+    <Fact>
+    Sub BiosReleaseDateIsTheLastEntrysConvertedFromItsOffset()
+        NewRepository()
+        WriteClass("Win32_BIOS", "ReleaseDate=20090101000000.000000+000", "ReleaseDate=20240131120000.000000+060")
+        Assert.Equal(Local(New Date(2024, 1, 31, 11, 0, 0)), Bios.ReleaseDate())
+        WriteClass("Win32_BIOS")
+        Assert.Equal(New Date, Bios.ReleaseDate())
+    End Sub
+
+    <Fact>
+    Sub DriverDateTakesANegativeOffset()
+        NewRepository()
+        WriteClass("Win32_VideoController", "DriverDate=20230615233000.500000-300")
+        Assert.Equal(Local(New Date(2023, 6, 16, 4, 30, 0, 500)), GraphicsDriver.DriverDate())
+    End Sub
+
+    <Fact>
+    Sub OperatingSystemDatesComeFromWin32OperatingSystem()
+        NewRepository()
+        WriteClass("Win32_OperatingSystem", "InstallDate=20220301080000.000000+000" & vbLf & "LastBootUpTime=20261214070000.000000+120")
+        Assert.Equal(Local(New Date(2022, 3, 1, 8, 0, 0)), Functiod.OperatingSystem.InstallationDate())
+        Assert.Equal(Local(New Date(2026, 12, 14, 5, 0, 0)), Functiod.OperatingSystem.LastBootUpTime())
+    End Sub
+
+    <Fact>
+    Sub UptimeSplitsMinutesIntoHoursPastAnHour()
+        Dim uptime As String = Functiod.OperatingSystem.Uptime()
+        Dim parts = Text.RegularExpressions.Regex.Match(uptime, "^(\d+) min(?: or (\d+) hour and (\d+) min)?$")
+        Assert.True(parts.Success, uptime)
+        Dim minutes As Integer = CInt(parts.Groups(1).Value)
+        Assert.Equal(minutes > 60, parts.Groups(2).Success)
+        If minutes > 60 Then Assert.Equal(minutes, CInt(parts.Groups(2).Value) * 60 + CInt(parts.Groups(3).Value))
+    End Sub
+
+    <Fact>
+    Sub ProcessorNameIsReadFromTheRegistry()
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0").SetValue("ProcessorNameString", "Acme Quad 3.2GHz")
+        Assert.Equal("Acme Quad 3.2GHz", Processor.Name())
+    End Sub
+
+End Class
