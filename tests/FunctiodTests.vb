@@ -68,13 +68,13 @@ Public Class FunctiodTests
     Sub OperatingSystemDatesComeFromWin32OperatingSystem()
         NewRepository()
         WriteClass("Win32_OperatingSystem", "InstallDate=20220301080000.000000+000" & vbLf & "LastBootUpTime=20261214070000.000000+120")
-        Assert.Equal(Local(New Date(2022, 3, 1, 8, 0, 0)), Functiod.OperatingSystem.InstallationDate())
-        Assert.Equal(Local(New Date(2026, 12, 14, 5, 0, 0)), Functiod.OperatingSystem.LastBootUpTime())
+        Assert.Equal(Local(New Date(2022, 3, 1, 8, 0, 0)), Functiod.os.InstallationDate())
+        Assert.Equal(Local(New Date(2026, 12, 14, 5, 0, 0)), Functiod.os.LastBootUpTime())
     End Sub
 
     <Fact>
     Sub UptimeSplitsMinutesIntoHoursPastAnHour()
-        Dim uptime As String = Functiod.OperatingSystem.Uptime()
+        Dim uptime As String = Functiod.os.Uptime()
         Dim parts = Text.RegularExpressions.Regex.Match(uptime, "^(\d+) min(?: or (\d+) hour and (\d+) min)?$")
         Assert.True(parts.Success, uptime)
         Dim minutes As Integer = CInt(parts.Groups(1).Value)

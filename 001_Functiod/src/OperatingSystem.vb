@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 Imports System.Math
 Imports System.Management
 
-Public Class OperatingSystem
+Public Class os
 
  Public Shared Function InstallationDate()
   Dim TheDateOS As Date
@@ -38,6 +38,15 @@ Public Class OperatingSystem
    Return (Minutes).ToString & " min or " & Div.ToString & " hour and " & RestMin & " min"
   Else
    Return (Minutes).ToString + " min"
+  End If
+ End Function
+
+ ' Callers compare the text with "32" and "64" and show it as "(64-bit)".
+ Public Shared Function getOsBitness()
+  If Environment.Is64BitOperatingSystem Then
+   Return "64"
+  Else
+   Return "32"
   End If
  End Function
 

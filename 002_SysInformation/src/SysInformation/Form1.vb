@@ -471,9 +471,9 @@ Public Class Form1
         'Name of Operating System
         lbloper.Text = "Operating System : " & My.Computer.Info.OSFullName
         'Installation Date
-        lblInsDt.Text = "Installed Date : " & Functiod.OperatingSystem.InstallationDate
+        lblInsDt.Text = "Installed Date : " & Functiod.os.InstallationDate
         'Last Boot Up
-        lblLastBootUpTime.Text = "Last Boot Up Time : " & Functiod.OperatingSystem.LastBootUpTime
+        lblLastBootUpTime.Text = "Last Boot Up Time : " & Functiod.os.LastBootUpTime
         'Internet Connection
         lblInternetCon.Text = "Internet : " & Functiod.internetConnectionAvaliable.IsConnectionAvailable
         'IpAddress
