@@ -1,7 +1,9 @@
 Imports System.IO
+Imports System.Reflection
 
 ''' <summary>
-''' Writes the WMI repository that the stand-in reads, and answers the message boxes the code opens.
+''' Writes the WMI repository that the stand-in reads, starts the main window on it, and answers
+''' the modal windows the code opens.
 ''' </summary>
 Module Machine
 
@@ -20,19 +22,54 @@ Module Machine
         File.WriteAllText(Path.Combine(Environment.GetEnvironmentVariable("WMI_REPOSITORY"), "root", space, className & ".txt"), String.Join(vbLf & vbLf, instances))
     End Sub
 
+    ''' <summary>One instance: its Property=Value lines.</summary>
+    Function Lines(ByVal ParamArray properties() As String) As String
+        Return String.Join(vbLf, properties)
+    End Function
+
+    ''' <summary>A repository with one instance of every class the window queries.</summary>
+    Sub WriteMachine()
+        NewRepository()
+        WriteClass("Win32_OperatingSystem", Lines("RegisteredUser=Anna", "Organization=Northwind", "CSDVersion=", "SerialNumber=00330-1", "Manufacturer=Microsoft Corporation", "BuildNumber=19045", "BuildType=Multiprocessor Free", "Version=10.0.19045", "InstallDate=20220301080000.000000+000", "LastBootUpTime=20261214070000.000000+000"))
+        WriteClass("Win32_VideoController", Lines("Caption=Iris Xe", "CurrentBitsPerPixel=32", "AdapterRAM=2147483648", "DriverVersion=31.0", "DriverDate=20240820000000.000000+000"))
+        WriteClass("Win32_Processor", Lines("Name=Acme Quad", "Manufacturer=Acme", "NumberOfCores=4", "NumberOfLogicalProcessors=8", "Role=CPU", "SocketDesignation=U3E1", "Architecture=9", "CurrentClockSpeed=2400", "Description=Family 6", "ProcessorId=BFEB", "ProcessorType=3", "Revision=35841", "MaxClockSpeed=2419", "CpuStatus=1"))
+        WriteClass("Win32_Battery", Lines("Availability=2", "EstimatedChargeRemaining=87", "BatteryStatus=1", "Caption=Internal Battery", "EstimatedRunTime=135", "Chemistry=6", "DesignVoltage=11100"))
+        WriteClass("Win32_BaseBoard", Lines("Product=8A4F", "Manufacturer=HP", "HostingBoard=True", "Removable=False", "Replaceable=False", "Version=41.3B", "SerialNumber=PHKWV0"))
+        WriteClass("Win32_MotherboardDevice", Lines("PrimaryBusType=PCI", "SecondaryBusType=ISA"))
+        WriteClass("Win32_BIOS", Lines("Manufacturer=AMI", "PrimaryBIOS=True", "SMBIOSPresent=True", "SMBIOSMajorVersion=3", "SMBIOSMinorVersion=2", "SMBIOSBIOSVersion=F.31", "ReleaseDate=20230405000000.000000+000"))
+        WriteClass("Win32_DisplayConfiguration", Lines("DisplayFrequency=60"))
+        WriteClass("Win32_PointingDevice", Lines("Caption=HID mouse", "Manufacturer=Microsoft", "PNPDeviceID=HID\VID_046D"))
+        WriteClass("Win32_Keyboard", Lines("Name=Enhanced (101- or 102-key)", "PNPDeviceID=ACPI\HPQ8001"))
+        WriteClass("Win32_StartupCommand", Lines("Caption=Updater", "Command=updater.exe", "User=Public"))
+        WriteClass("Win32_CDROMDrive", Lines("Caption=DVD RW", "Id=D:"))
+        WriteClass("Win32_SoundDevice", Lines("Caption=HD Audio", "Manufacturer=Realtek"))
+        WriteClass("Win32_PhysicalMemory", Lines("Caption=Physical Memory", "Capacity=8589934592", "BankLabel=BANK 0", "DataWidth=64", "FormFactor=12", "MemoryType=21", "InterleaveDataDepth=0", "InterleavePosition=1", "PartNumber=M471", "SerialNumber=1A2B", "Speed=3200", "TotalWidth=64", "TypeDetail=128"))
+        WriteClass("Win32_DiskDrive", Lines("Caption=Samsung SSD", "MediaType=Fixed hard disk media", "Size=500107862016", "DeviceID=PHYSICALDRIVE0", "FirmwareRevision=3B4Q", "InterfaceType=SCSI", "TotalCylinders=60801", "TotalHeads=255", "TotalSectors=976768065", "TotalTracks=15504255", "TracksPerCylinder=255"))
+        WriteClass("MSStorageDriver_ATAPISmartData", Lines("VendorSpecific={16,0,1,15,0,100,100,0,0,0,0,0,0,0,194,34,0,36,45,38,0,0}"))
+    End Sub
+
+    ''' <summary>Opens the main window as the program does: Load, then Shown.</summary>
+    Function StartWindow() As Sys_Information.Form1
+        Dim window As New Sys_Information.Form1
+        window.Show()
+        Application.DoEvents()
+        Return window
+    End Function
+
+    ''' <summary>Raises an event the way a user's action does, through the control's On method.</summary>
+    Sub Raise(ByVal target As Object, ByVal onMethod As String)
+        target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>
-    ''' Runs the action, answering each message box it opens with the given result; returns the
-    ''' texts of the boxes shown.
+    ''' Runs the action, handing each window it opens to the handler, which must close it.
     ''' </summary>
-    Function MessagesShown(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
-        Dim texts As New List(Of String)
+    Sub Answering(ByVal action As Action, ByVal handler As Action(Of Form))
+        Dim handled As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim closer As New Timer With {.Interval = 200}
         AddHandler closer.Tick, Sub()
-                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                        If box.GetType().Name = "MessageBoxForm" Then
-                                            texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box)))
-                                            box.DialogResult = answer
-                                        End If
+                                    For Each shown As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If shown.Visible AndAlso handled.Add(shown) Then handler(shown)
                                     Next
                                 End Sub
         closer.Start()
@@ -41,7 +78,30 @@ Module Machine
         Finally
             closer.Dispose()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action, answering each message box it opens with the given result; returns the
+    ''' texts of the boxes shown.
+    ''' </summary>
+    Function MessagesShown(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
+        Dim texts As New List(Of String)
+        Answering(action, Sub(box)
+                              If box.GetType().Name <> "MessageBoxForm" Then Return
+                              texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
+                              box.DialogResult = answer
+                          End Sub)
         Return texts
+    End Function
+
+    ''' <summary>The texts of a tree's nodes, each child after its parent.</summary>
+    Function Texts(ByVal nodes As TreeNodeCollection) As List(Of String)
+        Dim all As New List(Of String)
+        For Each node As TreeNode In nodes
+            all.Add(node.Text)
+            all.AddRange(Texts(node.Nodes))
+        Next
+        Return all
     End Function
 
 End Module
