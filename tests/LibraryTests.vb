@@ -6,9 +6,9 @@ Public Class LibraryTests
 
     ''' <summary>
     ''' Both Uninstall keys anew: Editor and its update in the native one beside a key with no
-    ''' DisplayName, Viewer in the 32-bit one. Each UninstallString touches the given file.
+    ''' DisplayName, Viewer in the 32-bit one, each uninstalled by MsiExec.exe.
     ''' </summary>
-    Friend Shared Sub SeedPrograms(ByVal marker As String)
+    Friend Shared Sub SeedPrograms()
         For Each keyName In {InstalledProgram.UninstallKey, InstalledProgram.UninstallKey32On64}
             Registry.LocalMachine.DeleteSubKeyTree(keyName, False)
         Next
@@ -18,10 +18,10 @@ Public Class LibraryTests
                            entry.SetValue(values(i), values(i + 1))
                        Next
                    End Sub
-        Seed(InstalledProgram.UninstallKey & "\{E1}", {"DisplayName", "Editor", "DisplayVersion", "2.1", "Publisher", "Acme", "UninstallString", "touch " & marker})
+        Seed(InstalledProgram.UninstallKey & "\{E1}", {"DisplayName", "Editor", "DisplayVersion", "2.1", "Publisher", "Acme", "UninstallString", "MsiExec.exe /X{E1}"})
         Seed(InstalledProgram.UninstallKey & "\{E1}.KB1", {"DisplayName", "Editor Hotfix", "ParentKeyName", "{E1}"})
         Seed(InstalledProgram.UninstallKey & "\Component", {"SystemComponent", "1"})
-        Seed(InstalledProgram.UninstallKey32On64 & "\{V3}", {"DisplayName", "Viewer", "DisplayVersion", "3.0", "Publisher", "Initech", "UninstallString", "touch " & marker})
+        Seed(InstalledProgram.UninstallKey32On64 & "\{V3}", {"DisplayName", "Viewer", "DisplayVersion", "3.0", "Publisher", "Initech", "UninstallString", "MsiExec.exe /X{V3}"})
     End Sub
 
     Private Shared Function Names(ByVal list As ListView) As String()
@@ -30,7 +30,7 @@ Public Class LibraryTests
 
     <Fact>
     Sub ProgramsOfTheNativeViewHaveNameVersionAndPublisher()
-        SeedPrograms("unused")
+        SeedPrograms()
         Dim list As New ListView
         list.CreateControl()
         Softwares.GetInstalledPrograms(list)
@@ -41,7 +41,7 @@ Public Class LibraryTests
 
     <Fact>
     Sub The64BitListAddsTheWow6432NodePrograms()
-        SeedPrograms("unused")
+        SeedPrograms()
         Dim list As New ListView
         list.CreateControl()
         Softwares.GetInstalledProgramson64bit(list)
@@ -50,27 +50,20 @@ Public Class LibraryTests
 
     <Fact>
     Sub UninstallRunsTheSelectedUninstallStringAndListsAgain()
-        Dim marker = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        SeedPrograms(marker)
+        SeedPrograms()
+        Dim log = UseInstallerStandIn()
         Dim list As New ListView
         list.CreateControl()
         Softwares.GetInstalledPrograms(list)
         list.Items.Cast(Of ListViewItem).Single(Function(row) row.Text = "Editor").Selected = True
         Softwares.UninstallSoftwares(list)
-        Assert.True(IO.File.Exists(marker))
+        Assert.Equal("/X{E1}" & vbLf, IO.File.ReadAllText(log))
         Assert.Equal({"Editor", "Editor Hotfix"}, Names(list))
-        IO.File.Delete(marker)
-        list.Items(0).Selected = False
-        Softwares.GetInstalledProgramson64bit(list)
-        list.Items.Cast(Of ListViewItem).Single(Function(row) row.Text = "Viewer").Selected = True
-        Softwares.UninstallSoftwares64bit(list)
-        Assert.True(IO.File.Exists(marker))
-        Assert.Equal({"Editor", "Editor Hotfix", "Viewer"}, Names(list))
     End Sub
 
     <Fact>
     Sub InstalledProgramsLeaveUpdatesOutUnlessAsked()
-        SeedPrograms("unused")
+        SeedPrograms()
         Dim programs = InstalledProgram.GetInstalledPrograms("", False)
         Assert.Equal({"Editor", "Viewer"}, programs.Select(Function(p) p.DisplayName).OrderBy(Function(n) n))
         Dim withUpdates = InstalledProgram.GetInstalledPrograms("", True)

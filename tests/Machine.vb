@@ -48,6 +48,37 @@ Module Machine
         WriteClass("MSStorageDriver_ATAPISmartData", Lines("VendorSpecific={16,0,1,15,0,100,100,0,0,0,0,0,0,0,194,34,0,36,45,38,0,0}"))
     End Sub
 
+    ''' <summary>
+    ''' Puts stubs/bin, where the installer stand-in MsiExec.exe is built, first on PATH; returns the
+    ''' fresh file where it records its arguments.
+    ''' </summary>
+    Function UseInstallerStandIn() As String
+        Dim stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "bin"))
+        If Not Environment.GetEnvironmentVariable("PATH").StartsWith(stubs) Then Environment.SetEnvironmentVariable("PATH", stubs & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Dim log As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("MSIEXEC_LOG", log)
+        Return log
+    End Function
+
+    ''' <summary>
+    ''' Starts the update server stand-in on a folder whose uploads/update6_0.txt is returned, and
+    ''' points http_proxy at it; the working folder becomes one holding C:/Windows/Temp.
+    ''' </summary>
+    Function StartUpdateServer(ByRef server As Process) As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(Path.Combine(folder, "www", "uploads"))
+        Directory.CreateDirectory(Path.Combine(folder, "C:", "Windows", "Temp"))
+        Environment.CurrentDirectory = folder
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        Dim port As Integer = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" www {1}", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "UpdateServer.exe"), port)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        server.StandardOutput.ReadLine()
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port)
+        Return Path.Combine(folder, "www", "uploads", "update6_0.txt")
+    End Function
+
     ''' <summary>Opens the main window as the program does: Load, then Shown.</summary>
     Function StartWindow() As Sys_Information.Form1
         Dim window As New Sys_Information.Form1

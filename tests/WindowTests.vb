@@ -138,7 +138,7 @@ Public Class WindowTests
 
     <Fact>
     Sub InstalledProgramsAndTheirCount()
-        LibraryTests.SeedPrograms("unused")
+        LibraryTests.SeedPrograms()
         WriteMachine()
         Using window = StartWindow()
             Assert.Equal("3", window.lblNoOfSoft.Text)
@@ -339,6 +339,43 @@ Public Class WindowTests
             Assert.Equal(New Drawing.Rectangle(0, 2, window.lststartup.Width, 325), window.lststartup.Bounds)
             Assert.False(window.butstartup1.Visible Or window.butstartup2.Visible Or window.butstartup3.Visible)
         End Using
+    End Sub
+
+    <Fact>
+    Sub CheckForUpdatesAsksWhenTheServerIsNewerAndTellsWhenItIsNot()
+        WriteMachine()
+        Dim server As Process = Nothing, working = Environment.CurrentDirectory
+        Dim update = StartUpdateServer(server)
+        Try
+            Using window = StartWindow()
+                IO.File.WriteAllText(update, "6.1")
+                Assert.Equal({"Update Available Do you want to go to download page now ?"}, MessagesShown(Sub() Raise(window.lblchfrUp, "OnClick"), DialogResult.No))
+                Assert.Equal("Check for Update", window.lblchfrUp.Text)
+                Assert.False(IO.File.Exists("C://Windows//Temp//update6_0.txt"))
+                IO.File.WriteAllText(update, "6.0")
+                Assert.Equal({"You are using the latest version of the software"}, MessagesShown(Sub() Raise(window.lblchfrUp, "OnClick")))
+                Assert.False(IO.File.Exists("C://Windows//Temp//update6_0.txt"))
+            End Using
+        Finally
+            server.Kill()
+            Environment.CurrentDirectory = working
+        End Try
+    End Sub
+
+    <Fact>
+    Sub UninstallRunsTheInstallerForAProgramOfEitherRegistryView()
+        LibraryTests.SeedPrograms()
+        WriteMachine()
+        Dim log = UseInstallerStandIn()
+        Using window = StartWindow()
+            window.bttnSoft.PerformClick()
+            For Each program In {"Editor", "Viewer"}
+                window.ProgramsLvw.Items.Cast(Of ListViewItem).Single(Function(row) row.Text = program).Selected = True
+                window.UninstallToolStripMenuItem.PerformClick()
+            Next
+            Assert.Equal("3", window.lblNoOfSoft.Text)
+        End Using
+        Assert.Equal("/X{E1}" & vbLf & "/X{V3}" & vbLf, IO.File.ReadAllText(log))
     End Sub
 
 End Class
