@@ -9,8 +9,8 @@ Public Class FunctiodTests
     <Fact>
     Sub StartupProgramsFillARowEachAfterClearingTheList()
         NewRepository()
-        WriteClass("Win32_StartupCommand", "Caption=Updater" & vbLf & "Command=updater.exe /q" & vbLf & "User=Public",
-                   "Caption=Mixer" & vbLf & "Command=mixer.exe" & vbLf & "User=Admin")
+        WriteClass("Win32_StartupCommand", Lines("Caption=Updater", "Command=updater.exe /q", "User=Public"),
+                   Lines("Caption=Mixer", "Command=mixer.exe", "User=Admin"))
         Dim list As New ListView
         list.Items.Add("stale")
         Startup.EnumerateStartupPro(list)
@@ -21,7 +21,7 @@ Public Class FunctiodTests
     <Fact>
     Sub SoundDevicesGetANodeEachWithTheirManufacturer()
         NewRepository()
-        WriteClass("Win32_SoundDevice", "Caption=HD Audio" & vbLf & "Manufacturer=Acme", "Caption=USB Audio" & vbLf & "Manufacturer=Generic")
+        WriteClass("Win32_SoundDevice", Lines("Caption=HD Audio", "Manufacturer=Acme"), Lines("Caption=USB Audio", "Manufacturer=Generic"))
         Dim tree As New TreeView
         sound.GetSoundDevices(tree)
         Assert.Equal({"Sound Device : HD Audio", "Sound Device : USB Audio"}, tree.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
@@ -31,7 +31,7 @@ Public Class FunctiodTests
     <Fact>
     Sub OpticalDrivesListCaptionAndLetter()
         NewRepository()
-        WriteClass("Win32_CDROMDrive", "Caption=DVD RW" & vbLf & "Id=E:")
+        WriteClass("Win32_CDROMDrive", Lines("Caption=DVD RW", "Id=E:"))
         Dim list As New ListView
         CDRomDrive.EnumDrives(list)
         Assert.Equal("DVD RW", list.Items(0).Text)
@@ -67,7 +67,7 @@ Public Class FunctiodTests
     <Fact>
     Sub OperatingSystemDatesComeFromWin32OperatingSystem()
         NewRepository()
-        WriteClass("Win32_OperatingSystem", "InstallDate=20220301080000.000000+000" & vbLf & "LastBootUpTime=20261214070000.000000+120")
+        WriteClass("Win32_OperatingSystem", Lines("InstallDate=20220301080000.000000+000", "LastBootUpTime=20261214070000.000000+120"))
         Assert.Equal(Local(New Date(2022, 3, 1, 8, 0, 0)), Functiod.os.InstallationDate())
         Assert.Equal(Local(New Date(2026, 12, 14, 5, 0, 0)), Functiod.os.LastBootUpTime())
     End Sub

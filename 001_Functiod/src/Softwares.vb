@@ -33,16 +33,19 @@ Public Class Softwares
     ''' Runs the selected program's UninstallString, waits for it, then lists the programs again.
     ''' </summary>
     Public Shared Function UninstallSoftwares(ByVal lstSoft As ListView)
-        Shell(lstSoft.SelectedItems(0).Tag, AppWinStyle.NormalFocus, True)
-        lstSoft.Items.Clear()
+        Uninstall(lstSoft)
         GetInstalledPrograms(lstSoft)
         Return Nothing
     End Function
 
     Public Shared Function UninstallSoftwares64bit(ByVal lstSoft As ListView)
-        Shell(lstSoft.SelectedItems(0).Tag, AppWinStyle.NormalFocus, True)
-        lstSoft.Items.Clear()
+        Uninstall(lstSoft)
         GetInstalledProgramson64bit(lstSoft)
         Return Nothing
     End Function
+
+    Private Shared Sub Uninstall(ByVal lstSoft As ListView)
+        Shell(lstSoft.SelectedItems(0).Tag, AppWinStyle.NormalFocus, True)
+        lstSoft.Items.Clear()
+    End Sub
 End Class
