@@ -2,10 +2,6 @@ Imports Functiod
 
 Public Class FunctiodTests
 
-    Private Shared Function Local(ByVal utc As Date) As Date
-        Return Date.SpecifyKind(utc, DateTimeKind.Utc).ToLocalTime()
-    End Function
-
     <Fact>
     Sub StartupProgramsFillARowEachAfterClearingTheList()
         NewRepository()

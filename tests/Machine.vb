@@ -125,6 +125,11 @@ Module Machine
         Return texts
     End Function
 
+    ''' <summary>A time given in UTC as local time, as the DMTF conversion gives it.</summary>
+    Function Local(ByVal utc As Date) As Date
+        Return Date.SpecifyKind(utc, DateTimeKind.Utc).ToLocalTime()
+    End Function
+
     ''' <summary>The texts of a tree's nodes, each child after its parent.</summary>
     Function Texts(ByVal nodes As TreeNodeCollection) As List(Of String)
         Dim all As New List(Of String)

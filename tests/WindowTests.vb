@@ -3,10 +3,6 @@ Imports Sys_Information
 
 Public Class WindowTests
 
-    Private Shared Function Local(ByVal utc As Date) As String
-        Return CStr(Date.SpecifyKind(utc, DateTimeKind.Utc).ToLocalTime())
-    End Function
-
     <Fact>
     Sub TheGeneralPanelDescribesTheMachine()
         WriteMachine()

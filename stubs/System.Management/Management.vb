@@ -23,11 +23,7 @@ Namespace System.Management
                 Dim at As Integer = line.IndexOf("="c)
                 If at > 0 Then
                     Dim value As String = line.Substring(at + 1).TrimEnd(ControlChars.Cr)
-                    If value.StartsWith("{") AndAlso value.EndsWith("}") Then
-                        properties(line.Substring(0, at).Trim()) = Array.ConvertAll(value.Trim("{"c, "}"c).Split(","c), Function(n) Byte.Parse(n.Trim()))
-                    Else
-                        properties(line.Substring(0, at).Trim()) = value
-                    End If
+                    properties(line.Substring(0, at).Trim()) = If(value.StartsWith("{") AndAlso value.EndsWith("}"), Array.ConvertAll(value.Trim("{"c, "}"c).Split(","c), Function(n) Byte.Parse(n.Trim())), CObj(value))
                 End If
             Next
         End Sub
