@@ -69,13 +69,12 @@ Public Class FunctiodTests
     End Sub
 
     <Fact>
-    Sub UptimeSplitsMinutesIntoHoursPastAnHour()
-        Dim uptime As String = Functiod.os.Uptime()
-        Dim parts = Text.RegularExpressions.Regex.Match(uptime, "^(\d+) min(?: or (\d+) hour and (\d+) min)?$")
-        Assert.True(parts.Success, uptime)
-        Dim minutes As Integer = CInt(parts.Groups(1).Value)
-        Assert.Equal(minutes > 60, parts.Groups(2).Success)
-        If minutes > 60 Then Assert.Equal(minutes, CInt(parts.Groups(2).Value) * 60 + CInt(parts.Groups(3).Value))
+    Sub UptimeCountsFromTheLastBootAndSplitsMinutesIntoHoursPastAnHour()
+        NewRepository()
+        WriteClass("Win32_OperatingSystem", "LastBootUpTime=" & Date.UtcNow.AddDays(-30).AddMinutes(-90).ToString("yyyyMMddHHmmss") & ".000000+000")
+        Assert.Equal("43290 min or 721 hour and 30 min", Functiod.os.Uptime())
+        WriteClass("Win32_OperatingSystem", "LastBootUpTime=" & Date.UtcNow.AddMinutes(-45).ToString("yyyyMMddHHmmss") & ".000000+000")
+        Assert.Equal("45 min", Functiod.os.Uptime())
     End Sub
 
     <Fact>

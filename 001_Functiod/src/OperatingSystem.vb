@@ -26,7 +26,8 @@ Public Class os
  Public Shared Function Uptime()
   Dim Div As Double
   Dim Minutes, RestMin As Integer
-  Dim TickCount = Environment.TickCount
+  ' Milliseconds since the last boot, taken from its time, as a tick count wraps after 24.9 days.
+  Dim TickCount = (Now - CDate(LastBootUpTime())).TotalMilliseconds
   ' Round uses banker's rounding: 5,430,000 ms gives 90.5, which rounds to 90, shown as "90 min or
   ' 1 hour and 30 min".
   Minutes = Round(TickCount / 1000 / 60)
