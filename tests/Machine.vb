@@ -44,8 +44,8 @@ Module Machine
         WriteClass("Win32_CDROMDrive", Lines("Caption=DVD RW", "Id=D:"))
         WriteClass("Win32_SoundDevice", Lines("Caption=HD Audio", "Manufacturer=Realtek"))
         WriteClass("Win32_PhysicalMemory", Lines("Caption=Physical Memory", "Capacity=8589934592", "BankLabel=BANK 0", "DataWidth=64", "FormFactor=12", "MemoryType=21", "InterleaveDataDepth=0", "InterleavePosition=1", "PartNumber=M471", "SerialNumber=1A2B", "Speed=3200", "TotalWidth=64", "TypeDetail=128"))
-        WriteClass("Win32_DiskDrive", Lines("Caption=Samsung SSD", "MediaType=Fixed hard disk media", "Size=500107862016", "DeviceID=PHYSICALDRIVE0", "FirmwareRevision=3B4Q", "InterfaceType=SCSI", "TotalCylinders=60801", "TotalHeads=255", "TotalSectors=976768065", "TotalTracks=15504255", "TracksPerCylinder=255"))
-        WriteClass("MSStorageDriver_ATAPISmartData", Lines("VendorSpecific={16,0,1,15,0,100,100,0,0,0,0,0,0,0,194,34,0,36,45,38,0,0}"))
+        WriteClass("Win32_DiskDrive", Lines("Caption=Samsung SSD", "MediaType=Fixed hard disk media", "Size=500107862016", "DeviceID=PHYSICALDRIVE0", "PNPDeviceID=SCSI\DISK&VEN_SAMSUNG\4&2A&0&000000", "FirmwareRevision=3B4Q", "InterfaceType=SCSI", "TotalCylinders=60801", "TotalHeads=255", "TotalSectors=976768065", "TotalTracks=15504255", "TracksPerCylinder=255"))
+        WriteClass("MSStorageDriver_ATAPISmartData", Lines("InstanceName=SCSI\Disk&Ven_Samsung\4&2a&0&000000_0", "VendorSpecific={16,0,1,15,0,100,100,0,0,0,0,0,0,0,194,34,0,36,45,38,0,0}"))
     End Sub
 
     ''' <summary>

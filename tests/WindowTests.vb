@@ -176,6 +176,20 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Sub EachTemperatureGoesToItsDiskByInstanceNameFromTheTemperatureEntry()
+        WriteMachine()
+        WriteClass("Win32_DiskDrive", Lines("Caption=Disk A", "PNPDeviceID=IDE\DISKA\5&1&0&0.0.0"), Lines("Caption=Disk B", "PNPDeviceID=IDE\DISKB\5&1&0&1.0.0"))
+        ' B's first attribute holds 194 in its raw value; A has no temperature entry; C is no listed disk.
+        WriteClass("MSStorageDriver_ATAPISmartData", Lines("InstanceName=IDE\DiskB\5&1&0&1.0.0_0", "VendorSpecific={16,0,9,0,0,100,100,194,0,0,0,0,0,0,194,34,0,36,45,41,0,0,0,0,0,0}"),
+                   Lines("InstanceName=IDE\DiskA\5&1&0&0.0.0_0", "VendorSpecific={16,0,9,0,0,100,100,5,0,0,0,0,0,0}"),
+                   Lines("InstanceName=IDE\DiskC\5&1&0&2.0.0_0", "VendorSpecific={16,0,194,34,0,36,45,40,0,0,0,0,0,0}"))
+        Using window = StartWindow()
+            Assert.DoesNotContain(Texts(window.trehrddsk.Nodes(0).Nodes), Function(text) text.StartsWith("Temperature"))
+            Assert.Equal("Temperature : 41 ºC", window.trehrddsk.Nodes(1).LastNode.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Sub MissingDiskClassesAreReportedAndTheTemperatureIsSkipped()
         WriteMachine()
         IO.File.Delete(IO.Path.Combine(Environment.GetEnvironmentVariable("WMI_REPOSITORY"), "root", "CIMV2", "Win32_DiskDrive.txt"))
@@ -348,12 +362,22 @@ Public Class WindowTests
                 Assert.Equal({"Update Available Do you want to go to download page now ?"}, MessagesShown(Sub() Raise(window.lblchfrUp, "OnClick"), DialogResult.No))
                 Assert.Equal("Check for Update", window.lblchfrUp.Text)
                 Assert.False(IO.File.Exists("C://Windows//Temp//update6_0.txt"))
-                IO.File.WriteAllText(update, "6.0")
+                IO.File.WriteAllText(update, "6.0" & vbCrLf)
                 Assert.Equal({"You are using the latest version of the software"}, MessagesShown(Sub() Raise(window.lblchfrUp, "OnClick")))
                 Assert.False(IO.File.Exists("C://Windows//Temp//update6_0.txt"))
+                ' A two-digit major version is newer; a copy left by an earlier check is replaced.
+                IO.File.WriteAllText(update, "10.0")
+                IO.File.WriteAllText("C://Windows//Temp//update6_0.txt", "6.0")
+                Assert.Equal({"Update Available Do you want to go to download page now ?"}, MessagesShown(Sub() Raise(window.lblchfrUp, "OnClick"), DialogResult.No))
+                ' With the server gone the error is shown and the label reset.
+                server.Kill()
+                server.WaitForExit()
+                Dim shown = MessagesShown(Sub() Raise(window.lblchfrUp, "OnClick"))
+                Assert.StartsWith("Error Checking for Updates: ", shown.Single())
+                Assert.Equal("Check for Update", window.lblchfrUp.Text)
             End Using
         Finally
-            server.Kill()
+            If Not server.HasExited Then server.Kill()
             Environment.CurrentDirectory = working
         End Try
     End Sub

@@ -503,7 +503,10 @@ Public Class Form1
             ' PrivateMemorySize64 is in bytes, so dividing by 1024 gives KB. For example,
             ' 5,242,880 bytes shows as 5,120.
             ListView1.Items(n).SubItems.Add(FormatNumber(System.Math.Round(p.PrivateMemorySize64 / 1024), 0))
-            ListView1.Items(n).SubItems.Add(p.StartTime.ToString.Trim)
+            ' The start time column is added empty first and filled after, so a start time that
+            ' can't be read leaves it empty and the ID stays in its own column.
+            ListView1.Items(n).SubItems.Add("")
+            ListView1.Items(n).SubItems(2).Text = p.StartTime.ToString.Trim
             ListView1.Items(n).SubItems.Add(p.Id)
             n = n + 1
         Next
@@ -640,7 +643,8 @@ Public Class Form1
                 On Error Resume Next
                 ListView1.Items.Add(p.ProcessName)
                 ListView1.Items(n).SubItems.Add(FormatNumber(System.Math.Round(p.PrivateMemorySize64 / 1024), 0))
-                ListView1.Items(n).SubItems.Add(p.StartTime.ToString.Trim)
+                ListView1.Items(n).SubItems.Add("")
+                ListView1.Items(n).SubItems(2).Text = p.StartTime.ToString.Trim
                 ListView1.Items(n).SubItems.Add(p.Id)
                 n = n + 1
             Next
@@ -670,7 +674,8 @@ Public Class Form1
             On Error Resume Next
             ListView1.Items.Add(p.ProcessName)
             ListView1.Items(n).SubItems.Add(FormatNumber(System.Math.Round(p.PrivateMemorySize64 / 1024), 0))
-            ListView1.Items(n).SubItems.Add(p.StartTime.ToString.Trim)
+            ListView1.Items(n).SubItems.Add("")
+            ListView1.Items(n).SubItems(2).Text = p.StartTime.ToString.Trim
             ListView1.Items(n).SubItems.Add(p.Id)
             n = n + 1
         Next

@@ -62,33 +62,37 @@ Partial Public Class Form1
         ' the label reading "Checking Updates".
         Select Case internetConnectionAvaliable.IsConnectionAvailable
             Case "Connected"
-                ' The file is downloaded to a fixed path and read back straight away, so the whole
-                ' file content is the version string.
-                My.Computer.Network.DownloadFile("http://www.vendor.example/uploads/update6_0.txt", "C://Windows//Temp//update6_0.txt")
-                Dim myUpdate As String = My.Computer.FileSystem.ReadAllText("C://Windows//Temp//update6_0.txt")
-                ' The file text is compared as a string, character by character, not as a number,
-                ' so "6.1" counts as newer than "6.0" because '1' sorts after '0'.
-                If myUpdate > "6.0" Then
-                    If MsgBox("Update Available Do you want to go to download page now ?", _
-                                    MsgBoxStyle.YesNo + MsgBoxStyle.Question, _
-                                    "Please Confirm") = MsgBoxResult.Yes Then
-                        ' This opens the same page as the logo click, which serves as the download
-                        ' page.
-                        System.Diagnostics.Process.Start("http://www.vendor.example/sys-information.html")
-                        ' The downloaded file is deleted on every path after reading, because
-                        ' DownloadFile without the overwrite flag throws if the target already
-                        ' exists, so the next check would fail.
-                        My.Computer.FileSystem.DeleteFile("C://Windows//Temp//update6_0.txt")
-                        lblchfrUp.Text = "Check for Update"
+                ' A failed download, read or page opening is shown, and the label is reset.
+                Try
+                    ' The file is downloaded to a fixed path, over any copy left by an earlier
+                    ' check, and read back straight away, so the whole file content is the version.
+                    My.Computer.Network.DownloadFile("http://www.vendor.example/uploads/update6_0.txt", "C://Windows//Temp//update6_0.txt", "", "", False, 100000, True)
+                    Dim myUpdate As String = My.Computer.FileSystem.ReadAllText("C://Windows//Temp//update6_0.txt")
+                    ' Compared as version numbers, so "10.0" is newer than "6.0" and "6.0" with a
+                    ' trailing newline is not.
+                    If New Version(myUpdate.Trim) > New Version("6.0") Then
+                        If MsgBox("Update Available Do you want to go to download page now ?", _
+                                        MsgBoxStyle.YesNo + MsgBoxStyle.Question, _
+                                        "Please Confirm") = MsgBoxResult.Yes Then
+                            ' This opens the same page as the logo click, which serves as the download
+                            ' page.
+                            System.Diagnostics.Process.Start("http://www.vendor.example/sys-information.html")
+                            ' The downloaded file is deleted on every path after reading.
+                            My.Computer.FileSystem.DeleteFile("C://Windows//Temp//update6_0.txt")
+                            lblchfrUp.Text = "Check for Update"
+                        Else
+                            My.Computer.FileSystem.DeleteFile("C://Windows//Temp//update6_0.txt")
+                            lblchfrUp.Text = "Check for Update"
+                        End If
                     Else
+                        MsgBox("You are using the latest version of the software")
                         My.Computer.FileSystem.DeleteFile("C://Windows//Temp//update6_0.txt")
                         lblchfrUp.Text = "Check for Update"
                     End If
-                Else
-                    MsgBox("You are using the latest version of the software")
-                    My.Computer.FileSystem.DeleteFile("C://Windows//Temp//update6_0.txt")
+                Catch ex As Exception
+                    MsgBox("Error Checking for Updates: " & ex.Message, MsgBoxStyle.Critical, "Error")
                     lblchfrUp.Text = "Check for Update"
-                End If
+                End Try
             Case "Not Connected"
                 MsgBox("Error Connecting to Internet", MsgBoxStyle.Critical, "Error")
                 lblchfrUp.Text = "Check for Updates"

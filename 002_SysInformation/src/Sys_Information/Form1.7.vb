@@ -13,16 +13,15 @@ Partial Public Class Form1
         ' only because the tree is cleared first and each Add appends at the end.
         Dim j As Integer = 0
         treeRAM.Nodes.Clear()
-        ' Any exception here ends the memory list at the module being filled, with no message;
-        ' nodes already added stay in the tree.
+        ' Any exception here ends the memory list at the module being filled and is shown; nodes
+        ' already added stay in the tree.
         Try
             Dim searcher As New ManagementObjectSearcher("root\CIMV2", "SELECT * FROM Win32_PhysicalMemory")
             For Each queryObj As ManagementObject In searcher.Get()
                 treeRAM.Nodes.Add(queryObj("Caption"))
-                ' Capacity is in bytes and is shown in whole GiB, e.g. 8589934592 / 1024 / 1024 /
-                ' 1024 = 8, shown as "8 GB"; a 512 MiB module gives 0.5, which Math.Round takes to
-                ' the even value 0.
-                treeRAM.Nodes(j).Nodes.Add("Capacity : " & Math.Round(queryObj("capacity") / 1024 / 1024 / 1024, 0) & " GB")
+                ' Capacity is in bytes and is shown in GiB to two places, e.g. 8589934592 / 1024 /
+                ' 1024 / 1024 = 8, shown as "8 GB"; a 512 MiB module gives "0.5 GB".
+                treeRAM.Nodes(j).Nodes.Add("Capacity : " & Math.Round(queryObj("capacity") / 1024 / 1024 / 1024, 2) & " GB")
                 treeRAM.Nodes(j).Nodes.Add("BankLabel : " & queryObj("BankLabel"))
                 treeRAM.Nodes(j).Nodes.Add("DataWidth : " & queryObj("DataWidth"))
                 ' The WMI value is compared with the listed strings; any value not listed,
@@ -247,6 +246,7 @@ Partial Public Class Form1
                 j = j + 1
             Next
         Catch ex As Exception
+            MessageBox.Show("An error occurred while querying for WMI data: " & ex.Message)
         End Try
         ' Plays the same role for the disk tree as j does for the memory tree.
         Dim k As Integer = 0
@@ -257,6 +257,8 @@ Partial Public Class Form1
             Dim searcher As New ManagementObjectSearcher("root\CIMV2", "SELECT * FROM Win32_DiskDrive")
             For Each queryObj As ManagementObject In searcher.Get()
                 trehrddsk.Nodes.Add(queryObj("Caption"))
+                ' The PNP device ID names the disk in the temperature step below.
+                trehrddsk.Nodes(k).Tag = queryObj("PNPDeviceID")
                 trehrddsk.Nodes(k).Nodes.Add("Media Type : " & queryObj("MediaType"))
                 ' Size is in bytes, e.g. 500107862016 / 1024 / 1024 / 1024 is about 465.76, shown
                 ' as "466 GB".
@@ -275,10 +277,8 @@ Partial Public Class Form1
             MessageBox.Show("An error occurred while querying for WMI data: " & err.Message)
         End Try
 
-        ' Each result is attached to the disk node at the same position, so this relies on this
-        ' query returning drives in the same order as Win32_DiskDrive above and no more of them
-        ' than there are disk nodes.
-        Dim i As Integer = 0
+        ' Each result is attached to the disk node whose PNP device ID its instance name begins
+        ' with, followed by "_", so the order and number of results do not matter.
         Try
             ' Uses the root\WMI namespace rather than root\CIMV2, so this query is made separately
             ' from the two above.
@@ -286,15 +286,19 @@ Partial Public Class Form1
                 "SELECT * FROM MSStorageDriver_ATAPISmartData")
             For Each queryObj As ManagementObject In searcher.Get()
                 ' The raw vendor-specific block is read as a byte array; the temperature is taken
-                ' from a fixed offset within it.
+                ' from its temperature entry.
                 Dim data() As Byte = DirectCast(queryObj.GetPropertyValue("VendorSpecific"), Byte())
-                'Get the index of entry where HDD temp (0xC2) is recorded
-                Dim entry As Integer = Array.IndexOf(data, CType(&HC2, Byte))
-                ' The value is taken five bytes after the first &HC2 byte found. If no byte
-                ' matches, entry is -1 and byte 4 is shown instead. An index past the end of the
-                ' array raises an exception that the ManagementException handler does not catch.
-                trehrddsk.Nodes(i).Nodes.Add("Temperature : " & data(entry + 5) & " ºC")
-                i = i + 1
+                'Get the index of entry where HDD temp (0xC2) is recorded: after a 2-byte revision come
+                'up to 30 attribute entries of 12 bytes, each starting with its ID
+                Dim entry As Integer = -1
+                For a As Integer = 2 To Math.Min(data.Length - 6, 350) Step 12
+                    If data(a) = &HC2 Then entry = a : Exit For
+                Next
+                ' The value is the entry's first raw byte, five bytes after its ID. Without such an
+                ' entry no temperature is shown.
+                For Each disk As TreeNode In trehrddsk.Nodes
+                    If entry >= 0 AndAlso InStr(1, CStr(queryObj("InstanceName")), disk.Tag & "_", CompareMethod.Text) = 1 Then disk.Nodes.Add("Temperature : " & data(entry + 5) & " ºC")
+                Next
             Next
         Catch err As ManagementException
             MsgBox("An error occurred while querying for WMI data: " & err.Message)

@@ -106,9 +106,9 @@ Public Class Report
             For Each memQueryObj As ManagementObject In memSearcher.Get()
                 RichTextBox1.Text &= "-------------RAM Details--------------------" & vbCrLf
                 RichTextBox1.Text &= "Caption : " & memQueryObj("Caption") & vbCrLf
-                ' Whole-GB rounding, e.g. 4294967296 bytes gives 4; a 536870912-byte module gives
-                ' 0.5, which rounds to even and shows 0.
-                RichTextBox1.Text &= "Capacity : " & Math.Round(memQueryObj("capacity") / (1024) / (1024) / (1024), 0) & " GB" & vbCrLf
+                ' GB to two places, e.g. 4294967296 bytes gives 4; a 536870912-byte module gives
+                ' 0.5.
+                RichTextBox1.Text &= "Capacity : " & Math.Round(memQueryObj("capacity") / (1024) / (1024) / (1024), 2) & " GB" & vbCrLf
                 RichTextBox1.Text &= "BankLabel : " & memQueryObj("BankLabel") & vbCrLf
                 RichTextBox1.Text &= "DataWidth : " & memQueryObj("DataWidth") & vbCrLf
 
@@ -712,8 +712,7 @@ Public Class Report
         ' Create object for saving
 
         Try
-            ' Errors from the dialog or the write end in the empty Catch below with no message
-            ' shown.
+            ' Errors from the dialog or the write are shown by the Catch below.
             Dim SaveFileDialog1 As New SaveFileDialog
 
             ' Set the properties
@@ -725,14 +724,13 @@ Public Class Report
             SaveFileDialog1.Filter = "Rich Text Files (*.rtf)|*.rtf| Report File (*.rept)|*.rept"
 
 
-            ' The file is written as plain text whichever of the two filter types is chosen,
-            ' including .rtf.
+            ' An .rtf file is written as rich text, any other as plain text.
             If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' Save it using name given
-                RichTextBox1.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
+                RichTextBox1.SaveFile(SaveFileDialog1.FileName, If(SaveFileDialog1.FileName.EndsWith(".rtf", StringComparison.OrdinalIgnoreCase), RichTextBoxStreamType.RichText, RichTextBoxStreamType.PlainText))
             End If
         Catch ex As Exception
-
+            MsgBox("Error Saving Report: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 End Class
