@@ -27,11 +27,11 @@ Public Class os
   Dim Div As Double
   Dim Minutes, RestMin As Integer
   ' Milliseconds since the last boot, taken from its time, as a tick count wraps after 24.9 days.
-  Dim TickCount = (Now - CDate(LastBootUpTime())).TotalMilliseconds
+  Dim Milliseconds = (Now - CDate(LastBootUpTime())).TotalMilliseconds
   ' Round uses banker's rounding: 5,430,000 ms gives 90.5, which rounds to 90, shown as "90 min or
   ' 1 hour and 30 min".
-  Minutes = Round(TickCount / 1000 / 60)
-  Dim Hours As Double = Round(TickCount / 1000 / 60 / 60, 2)
+  Minutes = Round(Milliseconds / 1000 / 60)
+  Dim Hours As Double = Round(Milliseconds / 1000 / 60 / 60, 2)
   Div = Floor(Minutes / 60)
   RestMin = Minutes Mod 60
   ' Exactly 60 minutes still gets the short form.

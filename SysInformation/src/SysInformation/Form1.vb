@@ -379,12 +379,12 @@ Public Class Form1
 
         'Find Screen Information
         '------------------------------------------
-        Dim Cap1, Cap2, Cap3 As String
+        Dim BitsPerPixel, ScreenHeight, ScreenWidth As String
         ' Integers are converted to strings here for the labels below. For example, the Display
         ' label reads "Display : 1920 x 1080 @ 32 Bit".
-        Cap1 = My.Computer.Screen.BitsPerPixel
-        Cap2 = My.Computer.Screen.Bounds.Height
-        Cap3 = My.Computer.Screen.Bounds.Width
+        BitsPerPixel = My.Computer.Screen.BitsPerPixel
+        ScreenHeight = My.Computer.Screen.Bounds.Height
+        ScreenWidth = My.Computer.Screen.Bounds.Width
         '------------------------------------------
 
 
@@ -438,9 +438,9 @@ Public Class Form1
             lblDisFreq.Text = "Frequency : " & .VideoFre & " Hz"
         End With
 
-        lblDisplay.Text = "Display : " & Cap3 & " x " & Cap2 & " @ " & Cap1 & " Bit"
-        lblDisHght.Text = "Height : " & Cap2
-        lblDisWdth.Text = "Width : " & Cap3
+        lblDisplay.Text = "Display : " & ScreenWidth & " x " & ScreenHeight & " @ " & BitsPerPixel & " Bit"
+        lblDisHght.Text = "Height : " & ScreenHeight
+        lblDisWdth.Text = "Width : " & ScreenWidth
 
         'Enable the ProgressBar Updater
         tmrCpu.Enabled = True
@@ -515,7 +515,7 @@ Public Class Form1
     'On Click Events
 
     'Shut Down Panel
-    Private Sub PictureBox2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles picPower.Click
+    Private Sub picPower_Click(ByVal sender As Object, ByVal e As EventArgs) Handles picPower.Click
         ' Opening one panel hides the other two, so at most one of panShut, panSet and panFile is
         ' visible. A Boolean has only two values, so Case Else never runs.
         Select Case panShut.Visible
@@ -531,17 +531,17 @@ Public Class Form1
     End Sub
 
     'Animation for power button
-    Private Sub PictureBox2_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles picPower.MouseHover
+    Private Sub picPower_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles picPower.MouseHover
         picPower.Height = 30
         picPower.Width = 30
     End Sub
-    Private Sub PictureBox2_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles picPower.MouseLeave
+    Private Sub picPower_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles picPower.MouseLeave
         picPower.Height = 25
         picPower.Width = 25
     End Sub
 
     'Shutting down PC
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnShut.Click
+    Private Sub bttnShut_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnShut.Click
         ' shutdown.exe waits out its default timeout before acting. bttnAbort's "Shutdown -a" only
         ' cancels a shutdown or restart that is still pending.
         Shell("Shutdown -s")

@@ -56,7 +56,7 @@ Partial Public Class Form1
         SysInfoPic.Width = 64
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblchfrUp.Click
+    Private Sub lblchfrUp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblchfrUp.Click
         lblchfrUp.Text = "Checking Updates"
         ' Only the two listed results are handled; any other return value does nothing and leaves
         ' the label reading "Checking Updates".

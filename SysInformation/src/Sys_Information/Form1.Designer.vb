@@ -148,7 +148,7 @@ Partial Public Class Form1
         Me.procercmenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.EndProcessToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.startuprcmenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.SwitchToClassicddelst = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SwitchToClassicMenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.tmrCPU = New System.Windows.Forms.Timer(Me.components)
         Me.tmrRM = New System.Windows.Forms.Timer(Me.components)
         Me.tmrUpdate = New System.Windows.Forms.Timer(Me.components)
@@ -1118,15 +1118,15 @@ Partial Public Class Form1
         '
         'startuprcmenu
         '
-        Me.startuprcmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SwitchToClassicddelst})
+        Me.startuprcmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SwitchToClassicMenuToolStripMenuItem})
         Me.startuprcmenu.Name = "startuprcmenu"
         Me.startuprcmenu.Size = New System.Drawing.Size(181, 26)
         '
-        'SwitchToClassicddelst
+        'SwitchToClassicMenuToolStripMenuItem
         '
-        Me.SwitchToClassicddelst.Name = "SwitchToClassicddelst"
-        Me.SwitchToClassicddelst.Size = New System.Drawing.Size(180, 22)
-        Me.SwitchToClassicddelst.Text = "Switch to &Classic List"
+        Me.SwitchToClassicMenuToolStripMenuItem.Name = "SwitchToClassicMenuToolStripMenuItem"
+        Me.SwitchToClassicMenuToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.SwitchToClassicMenuToolStripMenuItem.Text = "Switch to &Classic List"
         '
         'tmrCPU
         '
@@ -1344,7 +1344,7 @@ Partial Public Class Form1
     Friend WithEvents EndProcessToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CreateReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents startuprcmenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents SwitchToClassicddelst As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SwitchToClassicMenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SwitchToClassicListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SkinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Skin1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -1354,7 +1354,7 @@ Partial Public Class Form1
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
 
-    Dim counte As Integer = 60
+    Dim counter As Integer = 60
 
 End Class
 End Namespace

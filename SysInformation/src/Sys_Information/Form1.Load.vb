@@ -242,29 +242,29 @@ Partial Public Class Form1
             trePro.Nodes(0).Nodes.Add("Processor Type : " & proType)
             trePro.Nodes(0).Nodes.Add("Revision : " & .ProRev)
             trePro.Nodes(0).Nodes.Add("Max Clock Speed : " & .ProMaxClockSpeed)
-            Dim statu As Object
+            Dim ProStat As Object
             ' Codes 5 and 6 both map to "Reserved". Any value outside 0 to 7 shows "No Value
             ' Found".
             If .ProStatus = "0" Then
-                statu = "Unknown"
+                ProStat = "Unknown"
             ElseIf .ProStatus = "1" Then
-                statu = "CPU Enabled"
+                ProStat = "CPU Enabled"
             ElseIf .ProStatus = "2" Then
-                statu = "CPU Disabled by User via BIOS Setup"
+                ProStat = "CPU Disabled by User via BIOS Setup"
             ElseIf .ProStatus = "3" Then
-                statu = "CPU Disabled by BIOS (POST Error)"
+                ProStat = "CPU Disabled by BIOS (POST Error)"
             ElseIf .ProStatus = "4" Then
-                statu = "CPU is Idle"
+                ProStat = "CPU is Idle"
             ElseIf .ProStatus = "5" Then
-                statu = "Reserved"
+                ProStat = "Reserved"
             ElseIf .ProStatus = "6" Then
-                statu = "Reserved"
+                ProStat = "Reserved"
             ElseIf .ProStatus = "7" Then
-                statu = "Other"
+                ProStat = "Other"
             Else
-                statu = "No Value Found"
+                ProStat = "No Value Found"
             End If
-            trePro.Nodes(0).Nodes.Add("Status : " & statu)
+            trePro.Nodes(0).Nodes.Add("Status : " & ProStat)
             trePro.ExpandAll()
             trevid.Nodes.Clear()
             trevid.Nodes.Add("Graphic Card : " & .VideoCardName)
@@ -300,13 +300,13 @@ Partial Public Class Form1
 
         ' Only "64" selects the 64-bit enumeration. "32" and any other or unexpected bitness value
         ' use the 32-bit one.
-        Dim sarc As Object = os.getOsBitness
-        If sarc = "32" Then
+        Dim os_arc As Object = os.getOsBitness
+        If os_arc = "32" Then
             ProgramsLvw.Items.Clear()
 
             Softwares.GetInstalledPrograms(ProgramsLvw)
 
-        ElseIf sarc = "64" Then
+        ElseIf os_arc = "64" Then
             ProgramsLvw.Items.Clear()
 
             Softwares.GetInstalledProgramson64bit(ProgramsLvw)

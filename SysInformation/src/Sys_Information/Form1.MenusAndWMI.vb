@@ -11,45 +11,45 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub lstPartitions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstPartitions.SelectedIndexChanged
-        Dim strr1 As String = lstPartitions.SelectedItem
-        Dim strr3 As String
+        Dim DriveName As String = lstPartitions.SelectedItem
+        Dim DriveFormat As String
         ' With nothing selected, SelectedItem is Nothing, which compares equal to "" in VB. In
         ' that case the labels and bars are left as they were.
-        If strr1 = "" Then
+        If DriveName = "" Then
 
         Else
             ' A drive that is not ready, such as an empty optical drive, throws when its sizes or
             ' format are read. This check must therefore come before any of those reads.
-            If My.Computer.FileSystem.GetDriveInfo(strr1).IsReady = True Then
+            If My.Computer.FileSystem.GetDriveInfo(DriveName).IsReady = True Then
 
                 ' Dividing bytes by 1024 three times gives binary gigabytes, which the labels call
                 ' GB. For example, 500,107,862,016 bytes / 1024^3 ≈ 465.76. The rounded result is
                 ' kept as a String, and the arithmetic below relies on implicit conversion back to
                 ' Double.
-                Dim strr1a As String = Math.Round((My.Computer.FileSystem.GetDriveInfo(strr1).AvailableFreeSpace / 1024 / 1024 / 1024), 2)
+                Dim Free As String = Math.Round((My.Computer.FileSystem.GetDriveInfo(DriveName).AvailableFreeSpace / 1024 / 1024 / 1024), 2)
 
-                Dim strr4a As String = Math.Round((My.Computer.FileSystem.GetDriveInfo(strr1).TotalSize / 1024 / 1024 / 1024), 2)
-                Dim tfreespace As String
-                Dim perc As String
-                Dim perc2 As String
-                lblTotal.Text = "Total Space: " & strr4a & " GB"
+                Dim Total As String = Math.Round((My.Computer.FileSystem.GetDriveInfo(DriveName).TotalSize / 1024 / 1024 / 1024), 2)
+                Dim Used As String
+                Dim Freepercent As String
+                Dim Usedpercent As String
+                lblTotal.Text = "Total Space: " & Total & " GB"
                 ' Percentages are taken from the rounded GB figures, not raw bytes. For example,
                 ' 120.5 free of 465.76 total is 25.87 %, shown as 26.
-                perc = Math.Round(((strr1a / strr4a) * 100), 0)
-                lblfree.Text = "Free Space: " & strr1a & " GB ( " & perc & " % Free )"
-                strr3 = CStr(My.Computer.FileSystem.GetDriveInfo(strr1).DriveFormat)
-                lblformat.Text = "Drive Format: " & strr3
-                ' This holds used space, which is total minus free. perc2 below is its share of
-                ' the total, so 345.26 of 465.76 gives 74 %.
-                tfreespace = CStr(CDbl(strr4a) - CDbl(strr1a))
-                perc2 = Math.Round((tfreespace / strr4a) * 100, 0)
-                lblUsedSpace.Text = "Used Space: " & (strr4a - strr1a) & " GB ( " & perc2 & " % Used )"
+                Freepercent = Math.Round(((Free / Total) * 100), 0)
+                lblfree.Text = "Free Space: " & Free & " GB ( " & Freepercent & " % Free )"
+                DriveFormat = My.Computer.FileSystem.GetDriveInfo(DriveName).DriveFormat
+                lblformat.Text = "Drive Format: " & DriveFormat
+                ' Used space is total minus free. Usedpercent below is its share of the total, so
+                ' 345.26 of 465.76 gives 74 %.
+                Used = Total - Free
+                Usedpercent = Math.Round((Used / Total) * 100, 0)
+                lblUsedSpace.Text = "Used Space: " & (Total - Free) & " GB ( " & Usedpercent & " % Used )"
                 ' ProgressBar.Value must lie within Minimum..Maximum. Both percentages stay within
                 ' 0..100 as long as free space does not exceed total space.
                 prsUsdSpace.Maximum = 100
-                prsUsdSpace.Value = CInt(perc2)
+                prsUsdSpace.Value = Usedpercent
                 prsFreeSpace.Maximum = 100
-                prsFreeSpace.Value = perc
+                prsFreeSpace.Value = Freepercent
 
             Else
                 lblfree.Text = "Free Space: Drive Not Ready"
@@ -67,15 +67,15 @@ Partial Public Class Form1
     ''' 1, then 0 on the tick that refreshes, so a full cycle is 61 ticks.
     ''' </summary>
     Private Sub tmrUpdate_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrUpdate.Tick
-        lblUpdateIn.Text = "Update in : " & CStr(counte) & " Sec"
-        If counte = 0 Then
+        lblUpdateIn.Text = "Update in : " & counter & " Sec"
+        If counter = 0 Then
             Updat()
             ' Form1_Shown is reused as a plain routine with Nothing for sender and e, so it must
             ' not read either argument.
             Form1_Shown(Nothing, Nothing)
-            counte = 60
+            counter = 60
         Else
-            counte = counte - 1
+            counter = counter - 1
         End If
 
     End Sub
@@ -100,7 +100,7 @@ Partial Public Class Form1
         Form1_Load(Nothing, Nothing)
         Form1_Shown(Nothing, Nothing)
         lblstatus.Visible = False
-        counte = 60
+        counter = 60
         bttnStopUpdateTimer.Checked = False
         MsgBox("Datas Refreshed", MsgBoxStyle.Information)
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class Form1
     ''' This is a one-way layout change. It hides the three startup buttons and stretches the list
     ''' to 325 pixels starting at y = 2, and nothing here restores the earlier layout.
     ''' </summary>
-    Private Sub SwitchToClassicMenuToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles SwitchToClassicddelst.Click
+    Private Sub SwitchToClassicMenuToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles SwitchToClassicMenuToolStripMenuItem.Click
         lststartup.HeaderStyle = ColumnHeaderStyle.Clickable
         lststartup.Height = 325
         lststartup.Location = New Point(lststartup.Location.X, 2)

@@ -18,7 +18,7 @@ Partial Public Class Form1
         Form1_Shown(Nothing, Nothing)
         lblstatus.Visible = False
         ' Restarts the automatic update countdown.
-        counte = 60
+        counter = 60
         bttnStopUpdateTimer.Checked = False
 
         MsgBox("Datas Refreshed", MsgBoxStyle.Information)
