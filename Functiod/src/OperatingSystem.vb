@@ -31,7 +31,6 @@ Public Class os
   ' Round uses banker's rounding: 5,430,000 ms gives 90.5, which rounds to 90, shown as "90 min or
   ' 1 hour and 30 min".
   Minutes = Round(Milliseconds / 1000 / 60)
-  Dim Hours As Double = Round(Milliseconds / 1000 / 60 / 60, 2)
   Div = Floor(Minutes / 60)
   RestMin = Minutes Mod 60
   ' Exactly 60 minutes still gets the short form.

@@ -36,97 +36,97 @@ Public Class Form1
         Private objMgmt As System.Management.ManagementObject
 
         'Variable For Video Card
-         Private m_videoCard As [String]
+         Private m_videoCard As String
         'Variable for processor
-         Private m_Processor As [String]
+         Private m_Processor As String
 
         'Variables for OS
-         Private m_OsBuildType As [String]
-         Private m_OsBuildNumber As [String]
-         Private m_OsSerial As [String]
-         Private m_OsManufacturer As [String]
-         Private m_OsCsdVersion As [String]
-         Private m_OsVersion As [String]
-         Private m_OsArchitecture As [String]
-         Private m_OsCsName As [String]
+         Private m_OsBuildType As String
+         Private m_OsBuildNumber As String
+         Private m_OsSerial As String
+         Private m_OsManufacturer As String
+         Private m_OsCsdVersion As String
+         Private m_OsVersion As String
+         Private m_OsArchitecture As String
+         Private m_OsCsName As String
 
         'Variables for Motherboard
-         Private m_MoModel As [String]
-         Private m_MoManufa As [String]
-         Private m_MoSerial As [String]
+         Private m_MoModel As String
+         Private m_MoManufa As String
+         Private m_MoSerial As String
 
         'Vairables for BIOS
-         Private m_BiosManu As [String]
-         Private m_BiosVers As [String]
+         Private m_BiosManu As String
+         Private m_BiosVers As String
 
         'Vairables for CPU
-         Private m_proManu As [String]
-         Private m_ProCores As [String]
-         Private m_NoOfLgPro As [String]
-         Private m_ProStep As [String]
-         Private m_ProSocket As [String]
+         Private m_proManu As String
+         Private m_ProCores As String
+         Private m_NoOfLgPro As String
+         Private m_ProStep As String
+         Private m_ProSocket As String
 
         'Vairables for Display and Sound
-         Private m_VidoBPP As [String]
-         Private m_VidoAdapRM As [String]
-         Private m_VidoDrivrVer As [String]
-         Private m_frequency As [String]
+         Private m_VidoBPP As String
+         Private m_VidoAdapRM As String
+         Private m_VidoDrivrVer As String
+         Private m_frequency As String
 
 
         Public Sub New()
             'Retrieval Code for the Video Panel
             For Each objMgmt As System.Management.ManagementObject In objDS.Get()
                 'Display Screen
-                m_frequency = CStr(objMgmt("displayfrequency"))
+                m_frequency = objMgmt("displayfrequency")
             Next
 
             'BIOS Retrieval
             For Each objMgmt As System.Management.ManagementObject In objBS.Get()
                 'BIOS Manufacture
-                m_BiosManu = CStr(objMgmt("manufacturer"))
+                m_BiosManu = objMgmt("manufacturer")
                 'BIOS Version
-                m_BiosVers = CStr(objMgmt("smbiosbiosversion"))
+                m_BiosVers = objMgmt("smbiosbiosversion")
             Next
 
             'MotherBoard Retrieval Code
             For Each objMgmt As System.Management.ManagementObject In objBB.Get()
                 'MotherBoard Model
                 On Error Resume Next
-                m_MoModel = CStr(objMgmt("product"))
+                m_MoModel = objMgmt("product")
                 'MotherBoard Manufacture
                 On Error Resume Next
-                m_MoManufa = CStr(objMgmt("manufacturer"))
+                m_MoManufa = objMgmt("manufacturer")
                 'MotherBoard Serial
                 On Error Resume Next
-                m_MoSerial = CStr(objMgmt("serialnumber"))
+                m_MoSerial = objMgmt("serialnumber")
             Next
 
             'Retreival Code for the OperatingSystem
             For Each objMgmt As System.Management.ManagementObject In objOS.Get()
 
                 'Build Type
-                m_OsBuildType = CStr(objMgmt("buildtype"))
+                m_OsBuildType = objMgmt("buildtype")
                 'Build Number
                 On Error Resume Next
-                m_OsBuildNumber = CStr(objMgmt("buildnumber"))
+                m_OsBuildNumber = objMgmt("buildnumber")
                 'OS Install Serial
                 On Error Resume Next
-                m_OsSerial = CStr(objMgmt("serialnumber"))
+                m_OsSerial = objMgmt("serialnumber")
                 'OS Manufacture
                 On Error Resume Next
-                m_OsManufacturer = CStr(objMgmt("manufacturer"))
+                m_OsManufacturer = objMgmt("manufacturer")
                 'OS Service Pack
                 On Error Resume Next
-                m_OsCsdVersion = CStr(objMgmt("csdversion"))
+                m_OsCsdVersion = objMgmt("csdversion")
                 'OS Version
                 On Error Resume Next
-                m_OsVersion = CStr(objMgmt("Version"))
+                m_OsVersion = objMgmt("Version")
                 'OS Architecture
                 On Error Resume Next
-                m_OsArchitecture = CStr(objMgmt("osarchitecture"))
+                m_OsArchitecture = objMgmt("osarchitecture")
                 'Computer Name
                 On Error Resume Next
-                m_OsCsName = CStr(objMgmt("csname"))
+                m_OsCsName = objMgmt("csname")
 
             Next
 
@@ -134,12 +134,11 @@ Public Class Form1
             For Each objMgmt As System.Management.ManagementObject In objVid.Get()
                 'Video Descriptipn
                 On Error Resume Next
-                m_videoCard = CStr(objMgmt("caption"))
+                m_videoCard = objMgmt("caption")
                 'BPP
                 On Error Resume Next
-                ' ToString is used here instead of CStr, so a property that comes back Nothing
-                ' raises an error; Resume Next then skips the assignment and m_VidoBPP keeps its
-                ' earlier value.
+                ' ToString on a property that comes back Nothing raises an error; Resume Next then
+                ' skips the assignment and m_VidoBPP keeps its earlier value.
                 m_VidoBPP = objMgmt("currentbitsperpixel").ToString
                 'Video Card RAM
                 On Error Resume Next
@@ -154,23 +153,23 @@ Public Class Form1
             For Each objMgmt As System.Management.ManagementObject In objPro.Get()
                 'What Processor Model
                 On Error Resume Next
-                m_Processor = CStr(objMgmt("name"))
+                m_Processor = objMgmt("name")
                 'Processor Manufacture
                 On Error Resume Next
-                m_proManu = CStr(objMgmt("manufacturer"))
+                m_proManu = objMgmt("manufacturer")
                 'Processor Cores
                 On Error Resume Next
-                m_ProCores = CStr(objMgmt("numberofcores"))
+                m_ProCores = objMgmt("numberofcores")
                 'Processor Logical Cores
                 On Error Resume Next
-                m_NoOfLgPro = CStr(objMgmt("numberoflogicalprocessors"))
+                m_NoOfLgPro = objMgmt("numberoflogicalprocessors")
                 'Processor Stepping
                 On Error Resume Next
                 ' Filled from Caption. This is the text the Stepping label shows.
-                m_ProStep = CStr(objMgmt("caption"))
+                m_ProStep = objMgmt("caption")
                 'Processor Socket
                 On Error Resume Next
-                m_ProSocket = CStr(objMgmt("socketdesignation"))
+                m_ProSocket = objMgmt("socketdesignation")
             Next
         End Sub
         ''' <summary>
@@ -490,7 +489,6 @@ Public Class Form1
 
         'Programs Listing
         '----------------------------------------------------------------------------------------------------------------------------
-        p = New Process
         Dim n As Integer = 0
 
         ' n indexes the row just added and must start at 0 after Clear. This relies on Items.Add
@@ -608,8 +606,8 @@ Public Class Form1
         Total = My.Computer.Info.TotalPhysicalMemory
         Free = My.Computer.Info.AvailablePhysicalMemory
         'Convert to GB
-        Total = Math.Round(CDbl(Total) / 1024 / 1024 / 1024, 2)
-        Free = Math.Round(CDbl(Free) / 1024 / 1024 / 1024, 2)
+        Total = Math.Round(Total / 1024 / 1024 / 1024, 2)
+        Free = Math.Round(Free / 1024 / 1024 / 1024, 2)
         ' Maximum and Value are Integer, so the strings are converted with rounding. 15.89 becomes
         ' 16, and 15.89 - 7.42 = 8.47 becomes 8.
         prsRM.Maximum = Total
@@ -631,11 +629,9 @@ Public Class Form1
     Private Sub tmrUpdateIN_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrUpdateIN.Tick
         lblUpdateIn.Text = "Update in : " & sCount.ToString
 
-        ' Same as testing sCount = 0.
-        If sCount.ToString = "0" Then
+        If sCount = 0 Then
             Dim n As Integer
             Dim p As Process
-            p = New Process
             n = 0
             ListView1.Items.Clear()
             For Each p In System.Diagnostics.Process.GetProcesses(My.Computer.Name)
@@ -666,7 +662,6 @@ Public Class Form1
 
         Dim n As Integer
         Dim p As Process
-        p = New Process
         n = 0
         ListView1.Items.Clear()
         For Each p In System.Diagnostics.Process.GetProcesses(My.Computer.Name)
@@ -822,7 +817,7 @@ Public Class Form1
             Dim Total As String = Math.Round(My.Computer.FileSystem.GetDriveInfo(DriveName).TotalSize / 1024 / 1024 / 1024, 2) ' Get the Size of Drive in bytes
             lblTotal.Text = "Total Space: " & Total & " GB"
 
-            Dim Freepercent As String = Math.Round((CDbl(Free) / CDbl(Total)) * 100, 0)
+            Dim Freepercent As String = Math.Round((Free / Total) * 100, 0)
             lblfree.Text = "Free Space: " & Free & " GB ( " & Freepercent & " % Free )"
             Dim DriveType As String = My.Computer.FileSystem.GetDriveInfo(DriveName).DriveFormat ' It is my understanding that what I think of as drive format is called drive type by this class
             lblformat.Text = "Drive Format: " & DriveType
@@ -830,7 +825,7 @@ Public Class Form1
             ' String minus String is evaluated as Double. 465.66 - 111.76 = 353.9, which is 76 %
             ' used.
             Dim Used As String = Total - Free
-            Dim Usedpercent As String = Math.Round((CDbl(Used) / CDbl(Total)) * 100, 0)
+            Dim Usedpercent As String = Math.Round((Used / Total) * 100, 0)
 
             lblUsedSpace.Text = "Used Space: " & Total - Free & " GB ( " & Usedpercent & " % Used )"
 
@@ -840,7 +835,7 @@ Public Class Form1
             prsUsdSpace.Value = Total - Free
 
             prsFreeSpace.Maximum = Total
-            prsFreeSpace.Value = CInt(Free)
+            prsFreeSpace.Value = Free
         Else
             lblfree.Text = "Free Space: Drive Not Ready"
             lblTotal.Text = "Total Space: Drive Not Ready"

@@ -202,19 +202,18 @@ Partial Public Class Form1
             trePro.Nodes(0).Nodes.Add("Socket Designation : " & .proSockDes)
             ' The architecture code is compared as text. Codes not listed, such as 4, 5, 7 or 8,
             ' show the fallback message.
-            Dim arch As Object = .proArchi
             Dim Archi As Object
-            If arch = "0" Then
+            If .proArchi = "0" Then
                 Archi = "x86"
-            ElseIf arch = "1" Then
+            ElseIf .proArchi = "1" Then
                 Archi = "MIPS"
-            ElseIf arch = "2" Then
+            ElseIf .proArchi = "2" Then
                 Archi = "Alpha"
-            ElseIf arch = "3" Then
+            ElseIf .proArchi = "3" Then
                 Archi = "Power Pc"
-            ElseIf arch = "6" Then
+            ElseIf .proArchi = "6" Then
                 Archi = "Itanium-based systems"
-            ElseIf arch = "9" Then
+            ElseIf .proArchi = "9" Then
                 Archi = "x64"
             Else
                 Archi = "Sorry No Value Found"

@@ -28,167 +28,115 @@ Partial Public Class Form1
                 ' including one above 23, shows "Sorry Not Found".
                 Select Case queryObj("FormFactor")
                     Case "0"
-                        Dim FF As String = "Unknown"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : Unknown")
                     Case "1"
-                        Dim FF As String = "Other"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : Other")
                     Case "2"
-                        Dim FF As String = "SIP"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : SIP")
                     Case "3"
-                        Dim FF As String = "DIP"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : DIP")
                     Case "4"
-                        Dim FF As String = "ZIP"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : ZIP")
                     Case "5"
-                        Dim FF As String = "SOJ"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : SOJ")
                     Case "6"
-                        Dim FF As String = "Proprietary"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : Proprietary")
                     Case "7"
-                        Dim FF As String = "SIMM"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : SIMM")
                     Case "8"
-                        Dim FF As String = "DIMM"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : DIMM")
                     Case "9"
-                        Dim FF As String = "TSOP"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : TSOP")
                     Case "10"
-                        Dim FF As String = "PGA"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : PGA")
                     Case "11"
-                        Dim FF As String = "RIMM"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : RIMM")
                     Case "12"
-                        Dim FF As String = "SODIMM"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : SODIMM")
                     Case "13"
-                        Dim FF As String = "SRIMM"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : SRIMM")
                     Case "14"
-                        Dim FF As String = "SMD"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : SMD")
                     Case "15"
-                        Dim FF As String = "SSMP"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : SSMP")
                     Case "16"
-                        Dim FF As String = "QFP"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : QFP")
                     Case "17"
-                        Dim FF As String = "TQFP"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : TQFP")
                     Case "18"
-                        Dim FF As String = "SOIC"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : SOIC")
                     Case "19"
-                        Dim FF As String = "LLC"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : LLC")
                     Case "20"
-                        Dim FF As String = "PLCC"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : PLCC")
                     Case "21"
-                        Dim FF As String = "BGA"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : BGA")
                     Case "22"
-                        Dim FF As String = "FPBGA"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : FPBGA")
                     Case "23"
-                        Dim FF As String = "LGA"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : LGA")
                     Case Else
-                        Dim FF As String = "Sorry Not Found"
-                        treeRAM.Nodes(j).Nodes.Add("Form Factor : " & FF)
+                        treeRAM.Nodes(j).Nodes.Add("Form Factor : Sorry Not Found")
                 End Select
                 ' Codes above 21 are not listed and show "Sorry Not Found".
                 Select Case queryObj("MemoryType")
                     Case "0"
-                        Dim MT As String = "Unknown"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : Unknown")
                     Case "1"
-                        Dim MT As String = "Other"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : Other")
                     Case "2"
-                        Dim MT As String = "DRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : DRAM")
                     Case "3"
-                        Dim MT As String = "Synchronous DRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : Synchronous DRAM")
                     Case "4"
-                        Dim MT As String = "Cache DRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : Cache DRAM")
                     Case "5"
-                        Dim MT As String = "EDO"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : EDO")
                     Case "6"
-                        Dim MT As String = "EDRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : EDRAM")
                     Case "7"
-                        Dim MT As String = "VRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : VRAM")
                     Case "8"
-                        Dim MT As String = "SRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : SRAM")
                     Case "9"
-                        Dim MT As String = "RAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : RAM")
                     Case "10"
-                        Dim MT As String = "ROM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : ROM")
                     Case "11"
-                        Dim MT As String = "Flash"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : Flash")
                     Case "12"
-                        Dim MT As String = "EEPROM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : EEPROM")
                     Case "13"
-                        Dim MT As String = "FEPROM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : FEPROM")
                     Case "14"
-                        Dim MT As String = "EPROM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : EPROM")
                     Case "15"
-                        Dim MT As String = "CDRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : CDRAM")
                     Case "16"
-                        Dim MT As String = "3DRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : 3DRAM")
                     Case "17"
-                        Dim MT As String = "SDRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : SDRAM")
                     Case "18"
-                        Dim MT As String = "SGRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : SGRAM")
                     Case "19"
-                        Dim MT As String = "RDRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : RDRAM")
                     Case "20"
-                        Dim MT As String = "DDR"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : DDR")
                     Case "21"
-                        Dim MT As String = "DDR2"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : DDR2")
                     Case Else
-                        Dim MT As String = "Sorry Not Found"
-                        treeRAM.Nodes(j).Nodes.Add("Memory Type : " & MT)
+                        treeRAM.Nodes(j).Nodes.Add("Memory Type : Sorry Not Found")
                 End Select
                 treeRAM.Nodes(j).Nodes.Add("Interleave Data Depth : " & queryObj("InterleaveDataDepth"))
                 Select Case queryObj("InterleavePosition")
                     Case "0"
-                        Dim IP As String = "NonInterleaved"
-                        treeRAM.Nodes(j).Nodes.Add("Interleave Position : " & IP)
+                        treeRAM.Nodes(j).Nodes.Add("Interleave Position : NonInterleaved")
                     Case "1"
-                        Dim IP As String = "FirstPosition"
-                        treeRAM.Nodes(j).Nodes.Add("Interleave Position : " & IP)
+                        treeRAM.Nodes(j).Nodes.Add("Interleave Position : FirstPosition")
                     Case "2"
-                        Dim IP As String = "Second Position"
-                        treeRAM.Nodes(j).Nodes.Add("Interleave Position : " & IP)
+                        treeRAM.Nodes(j).Nodes.Add("Interleave Position : Second Position")
                     Case Else
-                        Dim IP As String = "Sorry Not Found"
-                        treeRAM.Nodes(j).Nodes.Add("Interleave Position : " & IP)
+                        treeRAM.Nodes(j).Nodes.Add("Interleave Position : Sorry Not Found")
                 End Select
                 treeRAM.Nodes(j).Nodes.Add("Part Number : " & queryObj("PartNumber"))
                 treeRAM.Nodes(j).Nodes.Add("Serial Number : " & queryObj("SerialNumber"))
@@ -198,47 +146,33 @@ Partial Public Class Form1
                 ' including a sum of two of them such as 128 + 4 = 132, shows "Sorry Not Found".
                 Select Case queryObj("TypeDetail")
                     Case "1"
-                        Dim TD As String = "Reserved"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : Reserved")
                     Case "2"
-                        Dim TD As String = "Other"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : Other")
                     Case "4"
-                        Dim TD As String = "Unknown"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : Unknown")
                     Case "8"
-                        Dim TD As String = "First-Paged"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : First-Paged")
                     Case "16"
-                        Dim TD As String = "Static Column"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : Static Column")
                     Case "32"
-                        Dim TD As String = "Pseudo-Static"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : Pseudo-Static")
                     Case "64"
-                        Dim TD As String = "RAMBUS"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : RAMBUS")
                     Case "128"
-                        Dim TD As String = "Synchronous"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : Synchronous")
                     Case "256"
-                        Dim TD As String = "CMOS"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : CMOS")
                     Case "512"
-                        Dim TD As String = "EDO"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : EDO")
                     Case "1024"
-                        Dim TD As String = "Window DRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : Window DRAM")
                     Case "2048"
-                        Dim TD As String = "Cache DRAM"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : Cache DRAM")
                     Case "4096"
-                        Dim TD As String = "Nonvolatile"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : Nonvolatile")
                     Case Else
-                        Dim TD As String = "Sorry Not Found"
-                        treeRAM.Nodes(j).Nodes.Add("Type Detail : " & TD)
+                        treeRAM.Nodes(j).Nodes.Add("Type Detail : Sorry Not Found")
                 End Select
                 treeRAM.ExpandAll()
                 ' Advanced only after all child nodes of this module are added, so j keeps

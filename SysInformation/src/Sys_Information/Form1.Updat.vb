@@ -25,7 +25,6 @@ Partial Public Class Form1
         ' A new instance is created on each refresh. All the With members below read from this
         ' object.
         Dim objclass As New clsWMI
-        Dim objognitioo As Object
         With objclass
             lblRegUser.Text = "Registered User : " & .RegisteredUser
             lblRegOrg.Text = "Registered Organization : " & .RegisteredOrg
@@ -152,11 +151,9 @@ Partial Public Class Form1
             treeOper.Nodes.Item(0).Nodes.Add("Build Type : " & .OsBuildType)
             treeOper.Nodes.Item(0).Nodes.Add("Build Number : " & .OsBuildNum)
             treeOper.Nodes.Item(0).Nodes.Add("Version : " & .OsVersion)
-            Dim OsServcePack As Object
-            OsServcePack = .CSDVersion
             ' The late-bound Object comparison treats an empty or Nothing value as "", so either
             ' case reports "No Information Found".
-            If OsServcePack <> "" Then
+            If .CSDVersion <> "" Then
                 treeOper.Nodes.Item(0).Nodes.Add("Service Pack : " & .CSDVersion)
             Else
                 treeOper.Nodes.Item(0).Nodes.Add("Service Pack : No Information Found")
@@ -194,18 +191,17 @@ Partial Public Class Form1
 
             ' The codes are compared as strings. Codes not listed, such as 5, fall through to
             ' "Sorry No Value Found".
-            objognitioo = .proArchi
-            If objognitioo = "0" Then
+            If .proArchi = "0" Then
                 Proarc = "x86"
-            ElseIf objognitioo = "1" Then
+            ElseIf .proArchi = "1" Then
                 Proarc = "MIPS"
-            ElseIf objognitioo = "2" Then
+            ElseIf .proArchi = "2" Then
                 Proarc = "Alpha"
-            ElseIf objognitioo = "3" Then
+            ElseIf .proArchi = "3" Then
                 Proarc = "Power Pc"
-            ElseIf objognitioo = "6" Then
+            ElseIf .proArchi = "6" Then
                 Proarc = "Itanium-based systems"
-            ElseIf objognitioo = "9" Then
+            ElseIf .proArchi = "9" Then
                 Proarc = "x64"
             Else
                 Proarc = "Sorry No Value Found"
@@ -301,8 +297,6 @@ Partial Public Class Form1
         End If
         ' The count is read after the list is refilled, so it reflects this refresh only.
         lblNoOfSoft.Text = ProgramsLvw.Items.Count
-        'Code to change the number of program
-        lblNoOfSoft.Text = ProgramsLvw.Items.Count 'Code to display No Of Program installed
         lblstatus.Visible = False
     End Function
 End Class

@@ -17,9 +17,7 @@ Partial Public Class Form1
     ''' anything appended directly to it follows after that space.
     ''' </summary>
     Function VersionNumber()
-        Dim versoin As String
-        versoin = "v6.0 Build 315 "
-        Return versoin
+        Return "v6.0 Build 315 "
     End Function
 
 End Class

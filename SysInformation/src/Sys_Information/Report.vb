@@ -16,8 +16,8 @@ Public Class Report
         Dim osMemory As String = My.Computer.Info.TotalPhysicalMemory
         Dim Mem As String = My.Computer.Info.AvailablePhysicalMemory
         ' Bytes to GB rounded to two places, e.g. 8589934592 / 1024 / 1024 / 1024 = 8.
-        osMemory = Math.Round((osMemory / (1024) / (1024) / (1024)), 2)
-        Mem = Math.Round((Mem / (1024) / (1024) / (1024)), 2)
+        osMemory = Math.Round(osMemory / 1024 / 1024 / 1024, 2)
+        Mem = Math.Round(Mem / 1024 / 1024 / 1024, 2)
         ' Used memory comes from the already rounded GB figures, e.g. 8 - 3.25 = 4.75.
         Dim UsedMemory As String = osMemory - Mem
         ' Math.Round rounds halves to even, so 4.75 / 8 * 100 = 59.375 gives 59 and an exact 62.5
@@ -66,7 +66,7 @@ Public Class Report
              "Screen Height : " & My.Computer.Screen.Bounds.Height & vbCrLf & _
             "Bits Per Pixel : " & ws.VideoBPP & vbCrLf & _
             "Frequency : " & ws.VideoFre & vbCrLf & _
-             "Adapter RAM : " & Math.Round(ws.VideoAdapRAM / (1024) / (1024) / (1024), 0) & " GB" & vbCrLf & _
+             "Adapter RAM : " & Math.Round(ws.VideoAdapRAM / 1024 / 1024 / 1024, 0) & " GB" & vbCrLf & _
         "Video Driver Release Date : " & GraphicsDriver.DriverDate & vbCrLf & vbCrLf & _
             "-------------Graphic Card---------" & vbCrLf & vbCrLf & _
             "----------Hard disk--------" & vbCrLf & vbCrLf
@@ -86,7 +86,7 @@ Public Class Report
                 RichTextBox1.Text += "Harddisk Type : " & queryObj("mediatype") & vbCrLf
                 ' Size is in bytes and rounded to whole GB, e.g. 500107862016 bytes gives 465.76,
                 ' shown as 466.
-                RichTextBox1.Text += "Harddisk Size : " & Math.Round(queryObj("size") / (1024) / (1024) / (1024), 0) & " GB" & vbCrLf
+                RichTextBox1.Text += "Harddisk Size : " & Math.Round(queryObj("size") / 1024 / 1024 / 1024, 0) & " GB" & vbCrLf
                 RichTextBox1.Text += "Device ID : " & queryObj("deviceid") & vbCrLf
                 RichTextBox1.Text += "Firmware Revision : " & queryObj("firmwarerevision") & vbCrLf
                 RichTextBox1.Text += "Interface Type : " & queryObj("interfacetype") & vbCrLf
@@ -108,7 +108,7 @@ Public Class Report
                 RichTextBox1.Text &= "Caption : " & memQueryObj("Caption") & vbCrLf
                 ' GB to two places, e.g. 4294967296 bytes gives 4; a 536870912-byte module gives
                 ' 0.5.
-                RichTextBox1.Text &= "Capacity : " & Math.Round(memQueryObj("capacity") / (1024) / (1024) / (1024), 2) & " GB" & vbCrLf
+                RichTextBox1.Text &= "Capacity : " & Math.Round(memQueryObj("capacity") / 1024 / 1024 / 1024, 2) & " GB" & vbCrLf
                 RichTextBox1.Text &= "BankLabel : " & memQueryObj("BankLabel") & vbCrLf
                 RichTextBox1.Text &= "DataWidth : " & memQueryObj("DataWidth") & vbCrLf
 
