@@ -56,7 +56,7 @@ Public Class GraphicsDriver
     End Function
 End Class
 Public Class sound
-    Public Shared Function GetSoundDevices(ByVal Tred As TreeView)
+    Public Shared Function GetSoundDevices(ByVal treSnd As TreeView)
         Dim objWMIService As Management.ManagementObjectSearcher
         Dim colItems As Management.ManagementObject
         Dim I As Integer
@@ -65,10 +65,10 @@ Public Class sound
             objWMIService = New ManagementObjectSearcher("root\CIMV2", "SELECT * FROM Win32_SoundDevice")
 
             For Each colItems In objWMIService.Get()
-                Tred.Nodes.Add("Sound Device : " & colItems("Caption"))
+                treSnd.Nodes.Add("Sound Device : " & colItems("Caption"))
                 ' Nodes(I) is the device node just added only if the tree starts empty.
-                Tred.Nodes(I).Nodes.Add("Manufacturer : " & colItems("Manufacturer"))
-                Tred.ExpandAll()
+                treSnd.Nodes(I).Nodes.Add("Manufacturer : " & colItems("Manufacturer"))
+                treSnd.ExpandAll()
                 I = I + 1
             Next
         Catch objException As ManagementException

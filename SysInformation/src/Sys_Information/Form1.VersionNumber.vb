@@ -4,7 +4,6 @@ Option Explicit On
 Imports System
 Imports Microsoft.Win32
 Imports System.Management
-Imports Functiod.EnvironmentInformationEx
 
 
 Namespace Sys_Information
