@@ -70,7 +70,6 @@ Public Class Report
         "Video Driver Release Date : " & GraphicsDriver.DriverDate & vbCrLf & vbCrLf & _
             "-------------Graphic Card---------" & vbCrLf & vbCrLf & _
             "----------Hard disk--------" & vbCrLf & vbCrLf
-        Dim i1 As Integer = 0
         ' These keep their value across modules, but every Select Case below has a Case Else, so
         ' each module's line always gets a fresh value.
         Dim Format, MemoryType, InterleavePosition, TypeDetail As Object
